@@ -1,0 +1,7 @@
+Public Class flag
+
+    Private Sub Ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ok.Click
+        DialogResult = DialogResult.OK
+    End Sub
+
+End Class
