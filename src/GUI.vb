@@ -54,11 +54,12 @@ Public Class GUI
       Dim Flag As Boolean = False
 
       lov.Items.Clear()
-      ' Every line of the text gets a CRLF in front, so each piece after the split starts with a
-      ' line feed. That character later becomes the leading field t2(0), and the name always sits
-      ' at t2(1).
+      ' The text gets a CRLF in front and is split before every line feed, dropping a carriage
+      ' return before it, so each line is taken whether it ends in CRLF or a bare line feed, and
+      ' each piece after the split starts with a line feed. That character later becomes the
+      ' leading field t2(0), and the name always sits at t2(1).
       l1 = Chr(13) + Chr(10) + RCode.Text
-      t1 = l1.Split(Chr(13))
+      t1 = System.Text.RegularExpressions.Regex.Split(l1, "\r?(?=\n)")
       ' Each line adds at most one name, so t1.Length entries cannot overflow.
       ReDim namelst(t1.Length)
       For i = 0 To t1.Length - 1
