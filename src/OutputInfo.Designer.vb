@@ -71,7 +71,7 @@ Partial Class OutputInfo
         Me.chgRDataLocation.LinkColor = System.Drawing.Color.Teal
         Me.chgRDataLocation.Location = New System.Drawing.Point(40, 240)
         Me.chgRDataLocation.Name = "chgRDataLocation"
-        Me.chgRDataLocation.Size = New System.Drawing.Size(64, 16)
+        Me.chgRDataLocation.Size = New System.Drawing.Size(64, 24)
         Me.chgRDataLocation.TabIndex = 11
         Me.chgRDataLocation.TabStop = True
         Me.chgRDataLocation.Text = "[change]"
