@@ -23,8 +23,7 @@ Public Class ViewRBindingCode
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         SaveFileDialog1.Filter = "R Code file (*.R, *.txt)|*.R;*.txt"
-        SaveFileDialog1.ShowDialog()
-        If SaveFileDialog1.FileName <> String.Empty Then
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog1.FileName <> String.Empty Then
             ' Output mode replaces any existing file, and PrintLine adds one more line break after
             ' the text.
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
