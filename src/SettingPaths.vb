@@ -5,13 +5,12 @@ Public Class SettingPaths
 #Region "Form Control"
 
     ''' <summary>
-    ''' R.Text changes only when the dialog holds a file name, so an empty name never clears a
-    ''' chosen path.
+    ''' R.Text changes only when the dialog is confirmed with a file name, so cancelling or an empty
+    ''' name never clears or replaces a chosen path.
     ''' </summary>
     Private Sub RBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBrowse.Click
         OpenFileDialog1.Filter = "Executable files (*.exe)|*.exe"
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> String.Empty Then R.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName <> String.Empty Then R.Text = OpenFileDialog1.FileName
     End Sub
 
     ''' <summary>
