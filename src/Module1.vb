@@ -314,13 +314,13 @@ Module Module1
             If IO.File.Exists(outfile.DoNotAskMeAgain) Then
                 MoreRecentVersionAvailable = True
                 FileOpen(1, outfile.DoNotAskMeAgain, OpenMode.Input)
-                Do
+                Do Until EOF(1)
                     lookfor = LineInput(1)
                     If lookfor = MostRecentVersion Then
                         MoreRecentVersionAvailable = False
                         Exit Do
                     End If
-                Loop Until EOF(1)
+                Loop
                 FileClose(1)
                 If MoreRecentVersionAvailable Then IO.File.Delete(outfile.DoNotAskMeAgain)
             Else
