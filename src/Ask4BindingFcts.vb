@@ -71,7 +71,7 @@ Public Class Ask4BindingFcts
         Me.DialogResult = DialogResult.OK
     End Sub
 
-    Private Sub BindingFct_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingFct.TextChanged
+    Private Sub BindingFct_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingFct.TextChanged
         'If User switches between many binding functions as to which one is the suitable one, ask them for which one
         'they mean to register for the selected items
         Dim J As Integer = BindingFct.SelectedIndex
@@ -101,7 +101,7 @@ Public Class Ask4BindingFcts
     End Function
 
 
-    Private Sub MenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub MenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         System.Diagnostics.Process.Start(Instructions)
     End Sub
 End Class

@@ -19,7 +19,7 @@ Public Class GUI
       RCode.Clear()
    End Sub
 
-   Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+   Private Sub GUI_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
       ' The title is set only on the first Load event.
       If FirstLoad Then
          FirstLoad = False
@@ -47,7 +47,7 @@ Public Class GUI
 
 #End Region 'RCode box
 #Region "Extract Objects List"
-   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtractObjectsList.Click
+   Private Sub ExtractObjectsList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtractObjectsList.Click
       Dim namelst(), t1(), l1, l2 As String
       Dim i, k As Integer
       Dim nobj As Integer = 0
@@ -107,7 +107,7 @@ Public Class GUI
       ExtractObjectsList.Enabled = False
    End Sub
 
-   Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add2SavedList.Click
+   Private Sub Add2SavedList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add2SavedList.Click
       Dim u, v As Object
       Dim Flag As Boolean
       For Each u In lov.SelectedItems()
@@ -131,7 +131,7 @@ Public Class GUI
    End Sub
 #End Region 'Extract Objects List
 #Region "Settings Group Box"
-   Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse2OutputDirectory.Click
+   Private Sub Browse2OutputDirectory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse2OutputDirectory.Click
       Dim fDlg As New FolderBrowserDialog
       Dim rslt As DialogResult
 
@@ -200,7 +200,7 @@ Public Class GUI
    End Sub
 #End Region
 #Region "Help, Menus"
-   Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+   Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
       System.Diagnostics.Process.Start(Instructions)
    End Sub
    Private Sub ViewTempDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewTempDir.Click

@@ -29,7 +29,7 @@ Public Class SettingPaths
     ''' <summary>
     ''' Without an Effect set here the drop is refused and DragDrop never fires.
     ''' </summary>
-    Private Sub MyLabel_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RBrowse.DragEnter
+    Private Sub RBrowse_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles RBrowse.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.All
         End If

@@ -37,7 +37,7 @@ Public Class ViewRBindingCode
         DialogResult = DialogResult.OK
     End Sub
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         ' Opens the manual with the program Windows associates with its file type.
         System.Diagnostics.Process.Start(Instructions)
     End Sub
