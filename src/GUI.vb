@@ -38,7 +38,7 @@ Public Class GUI
          FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input) ' Open file for input.
          Do Until EOF(1) ' Loop until end of file.
             ' Lines are joined again with CRLF, and the last line also gets one.
-            lins = lins & LineInput(1) & Chr(13) & Chr(10)
+            lins = lins & LineInput(1) & vbCrLf
          Loop
          FileClose(1)
          RCode.Text = lins
@@ -58,7 +58,7 @@ Public Class GUI
       ' return before it, so each line is taken whether it ends in CRLF or a bare line feed, and
       ' each piece after the split starts with a line feed. That character later becomes the
       ' leading field t2(0), and the name always sits at t2(1).
-      l1 = Chr(13) + Chr(10) + RCode.Text
+      l1 = vbCrLf + RCode.Text
       t1 = System.Text.RegularExpressions.Regex.Split(l1, "\r?(?=\n)")
       ' Each line adds at most one name, so t1.Length entries cannot overflow.
       ReDim namelst(t1.Length)
@@ -151,7 +151,7 @@ Public Class GUI
       ' ----------Check validity of a variety of input fields
       If RCode.Text.Length = 0 Then
          IsOk = False
-         msg = "R Code text box was left empty." & Chr(13) & Chr(10) & _
+         msg = "R Code text box was left empty." & vbCrLf & _
                "No R Code to submit!"
       End If
       ' Each check runs only if the earlier ones passed, so only the first problem is reported.
@@ -205,7 +205,7 @@ Public Class GUI
    End Sub
    Private Sub ViewTempDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewTempDir.Click
       If TmpDir.Length > 0 Then
-         MsgBox("Temporary files for " & Pkg.Name & " are saved to directory" & Chr(13) & Chr(10) & TmpDir, _
+         MsgBox("Temporary files for " & Pkg.Name & " are saved to directory" & vbCrLf & TmpDir, _
                 MsgBoxStyle.OKOnly, Pkg.Name & " temporary files")
       Else
          MsgBox("Directory location for temporary files storage is not set yet.", _
