@@ -45,7 +45,7 @@ Public Class Ask4BindingFcts
     End Sub
 
     Private Sub UndoSelectedItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UndoSelectedItems.Click
-        Dim O As Object, strOAllBinds As String() = New String(1) {}
+        Dim O As Object, strOAllBinds As String()
         If SavedObjectsAlongWithBindingFcts.SelectedItems.Count > 0 Then
             For Each O In SavedObjectsAlongWithBindingFcts.SelectedItems
                 ' Splitting on whitespace keeps the text before the first space, so this relies on

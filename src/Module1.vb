@@ -287,7 +287,7 @@ Module Module1
         Dim htmlcode As String = String.Empty
 
         Try
-            htmlcode = System.Text.Encoding.ASCII.GetString(client.DownloadData(Pkg.ChangeLog)) + String.Empty
+            htmlcode = System.Text.Encoding.ASCII.GetString(client.DownloadData(Pkg.ChangeLog))
 
         Catch ex As Exception
             MoreRecentVersionAvailable = False
